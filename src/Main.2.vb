@@ -207,4 +207,35 @@ Partial Class Main
         If Not startPath Like "*Debug" Then On Error Resume Next
         cmsHelp.Show(bHelp, bHelp.Width, bHelp.Height)
     End Sub
+
+    Private Sub tsmi_Click(sender As System.Object, e As System.EventArgs) Handles tsmiLBuy.Click, tsmiLInput.Click, tsmiLRetrieve.Click, tsmiHHelp.Click, tsmiHSupport.Click, tsmiHHome.Click, tsmiHLatest.Click, tsmiHRecommend.Click, tsmiHFB.Click, tsmiHTwitter.Click, tsmiHGP.Click, tsmiHAbout.Click
+        If Not startPath Like "*Debug" Then On Error Resume Next
+        ' Items that open a page set its address; the page opens after the Select.
+        Dim url As String = String.Empty
+        Select Case DirectCast(sender, ToolStripItem).Name
+            Case "tsmiLBuy" : url = "http://mitedex.example/p/time-and-date-calculator/#purchase"
+            Case "tsmiLInput"
+                Dim key As String = InputBox("Please input the license key:", "Input License Key")
+                ' Cancel gives an empty answer, which changes nothing.
+                If key.Length < 1 Then Exit Sub
+                If VerifyKey(key, licenseType) Then
+                    SaveSetting("Time and Date Calculator", "License", "Key", key)
+                    DisplayLicense(Me)
+                    MsgBox("Thank you, the license key has been accepted.", MsgBoxStyle.Information)
+                Else
+                    MsgBox("The license key is not valid, please check it and try again.", MsgBoxStyle.Exclamation)
+                End If
+            Case "tsmiLRetrieve" : url = "http://mitedex.example/p/time-and-date-calculator/#retrieve"
+            Case "tsmiHHelp" : url = "http://mitedex.example/p/time-and-date-calculator/#help"
+            Case "tsmiHSupport" : url = "http://mitedex.example/p/time-and-date-calculator/#support"
+            Case "tsmiHRecommend" : url = "http://mitedex.example/p/time-and-date-calculator/#recommend"
+            Case "tsmiHHome" : url = "http://mitedex.example/"
+            Case "tsmiHFB" : url = "http://mitedex.example/facebook"
+            Case "tsmiHTwitter" : url = "http://mitedex.example/twitter"
+            Case "tsmiHGP" : url = "http://mitedex.example/googleplus"
+            Case "tsmiHLatest" : CheckLatestVer()
+            Case "tsmiHAbout" : About.ShowDialog()
+        End Select
+        If url.Length > 0 Then Shell("explorer """ & url & """", AppWinStyle.NormalFocus)
+    End Sub
 End Class
