@@ -14,10 +14,12 @@ Module Declarer
 
     Public Sub Main()
         ' The first start records today's date; every start counts the days since then.
-        If GetSetting("Time and Date Calculator", "Trial", "FirstDay") = String.Empty Then
-            SaveSetting("Time and Date Calculator", "Trial", "FirstDay", Format(Today, "yyyy-MM-dd"))
+        Dim firstDay As String = GetSetting("Time and Date Calculator", "Trial", "FirstDay")
+        If firstDay = String.Empty Then
+            firstDay = Format(Today, "yyyy-MM-dd")
+            SaveSetting("Time and Date Calculator", "Trial", "FirstDay", firstDay)
         End If
-        usedDays = DateDiff(DateInterval.Day, CDate(GetSetting("Time and Date Calculator", "Trial", "FirstDay")), Today)
+        usedDays = DateDiff(DateInterval.Day, CDate(firstDay), Today)
 
         ' Only a key that passes VerifyKey sets the license type.
         VerifyKey(GetSetting("Time and Date Calculator", "License", "Key"), licenseType)
