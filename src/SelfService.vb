@@ -387,7 +387,7 @@ ErrPath:
                             ' One pass per day, so time grows with the span. Stepping past the
                             ' last valid Date raises and is reported below.
                             traFrom = traFrom.AddDays(1)
-                        Loop While traFrom <= traTo
+                        Loop While traFrom.Date <= traTo.Date
 
                         ' Display results.
                         .tb3Sun.Text = Format(CLng(staInc), "#,0").ToString

@@ -67,12 +67,13 @@ Public Class MainTests
     <Fact>
     Public Sub DaysOfWeekCountsEachDayInEitherOrder()
         form.rb3.Checked = True
-        form.dtp3From.Value = #12/1/2026#
-        form.dtp3To.Value = #12/31/2026#
+        ' Pickers keep their time of day; both end dates count whatever the times and the order.
+        form.dtp3From.Value = #12/1/2026 10:00:00 AM#
+        form.dtp3To.Value = #12/31/2026 9:00:00 AM#
         Assert.Equal(New String() {"4", "4", "5", "5", "5", "4", "4", "23", "8"}, DaysOfWeek())
-        form.dtp3From.Value = #1/31/2027#
-        form.dtp3To.Value = #1/1/2027#
-        Assert.Equal(New String() {"5", "4", "4", "4", "4", "5", "5", "21", "10"}, DaysOfWeek())
+        form.dtp3From.Value = #12/31/2026 9:00:00 AM#
+        form.dtp3To.Value = #12/1/2026 10:00:00 AM#
+        Assert.Equal(New String() {"4", "4", "5", "5", "5", "4", "4", "23", "8"}, DaysOfWeek())
     End Sub
 
     Private Function DaysOfWeek() As String()
