@@ -365,7 +365,7 @@ ErrPath:
                         Dim traFrom, traTo As Date
 
                         ' Swap if needed so the loop always walks forward.
-                        If DateDiff(DateInterval.Day, .dtp3From.Value, .dtp3To.Value) >= 0 Then
+                        If DateDiff(DateInterval.Day, .dtp3From.Value.Date, .dtp3To.Value.Date) >= 0 Then
                             traFrom = .dtp3From.Value
                             traTo = .dtp3To.Value
                         Else

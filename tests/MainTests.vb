@@ -74,6 +74,9 @@ Public Class MainTests
         form.dtp3From.Value = #12/31/2026 9:00:00 AM#
         form.dtp3To.Value = #12/1/2026 10:00:00 AM#
         Assert.Equal(New String() {"4", "4", "5", "5", "5", "4", "4", "23", "8"}, DaysOfWeek())
+        form.dtp3From.Value = #12/2/2026 10:00:00 AM#
+        form.dtp3To.Value = #12/1/2026 11:00:00 AM#
+        Assert.Equal(New String() {"0", "0", "1", "1", "0", "0", "0", "2", "0"}, DaysOfWeek())
     End Sub
 
     Private Function DaysOfWeek() As String()
