@@ -17,15 +17,15 @@ Partial Class Main
     Friend WithEvents Label10 As Label
     Friend WithEvents Label9 As Label
     Friend WithEvents nud1S As NumericUpDown
-    Friend WithEvents nudMs As Label
+    Friend WithEvents l1Mi As Label
     Friend WithEvents nud1Mi As NumericUpDown
-    Friend WithEvents nudHs As Label
+    Friend WithEvents l1H As Label
     Friend WithEvents nud1H As NumericUpDown
-    Friend WithEvents nudDs As Label
+    Friend WithEvents l1D As Label
     Friend WithEvents nud1D As NumericUpDown
-    Friend WithEvents nudWdd As Label
+    Friend WithEvents l1W As Label
     Friend WithEvents nud1W As NumericUpDown
-    Friend WithEvents nudModdd As Label
+    Friend WithEvents l1Mo As Label
     Friend WithEvents nud1Mo As NumericUpDown
     Friend WithEvents Label3 As Label
     Friend WithEvents nud1Y As NumericUpDown

@@ -42,7 +42,7 @@ Partial Class Main
     Friend WithEvents nud4H As System.Windows.Forms.NumericUpDown
     Friend WithEvents Label33 As System.Windows.Forms.Label
     Friend WithEvents nud4D As System.Windows.Forms.NumericUpDown
-    Friend WithEvents lables As System.Windows.Forms.Label
+    Friend WithEvents l4W As System.Windows.Forms.Label
     Friend WithEvents nud4W As System.Windows.Forms.NumericUpDown
     Friend WithEvents Label35 As System.Windows.Forms.Label
     Friend WithEvents nud4Mo As System.Windows.Forms.NumericUpDown

@@ -30,15 +30,15 @@ Partial Class Main
         Me.Label10 = New System.Windows.Forms.Label()
         Me.Label9 = New System.Windows.Forms.Label()
         Me.nud1S = New System.Windows.Forms.NumericUpDown()
-        Me.nudMs = New System.Windows.Forms.Label()
+        Me.l1Mi = New System.Windows.Forms.Label()
         Me.nud1Mi = New System.Windows.Forms.NumericUpDown()
-        Me.nudHs = New System.Windows.Forms.Label()
+        Me.l1H = New System.Windows.Forms.Label()
         Me.nud1H = New System.Windows.Forms.NumericUpDown()
-        Me.nudDs = New System.Windows.Forms.Label()
+        Me.l1D = New System.Windows.Forms.Label()
         Me.nud1D = New System.Windows.Forms.NumericUpDown()
-        Me.nudWdd = New System.Windows.Forms.Label()
+        Me.l1W = New System.Windows.Forms.Label()
         Me.nud1W = New System.Windows.Forms.NumericUpDown()
-        Me.nudModdd = New System.Windows.Forms.Label()
+        Me.l1Mo = New System.Windows.Forms.Label()
         Me.nud1Mo = New System.Windows.Forms.NumericUpDown()
         Me.Label3 = New System.Windows.Forms.Label()
         Me.nud1Y = New System.Windows.Forms.NumericUpDown()
@@ -137,7 +137,7 @@ Partial Class Main
         Me.nud4H = New System.Windows.Forms.NumericUpDown()
         Me.Label33 = New System.Windows.Forms.Label()
         Me.nud4D = New System.Windows.Forms.NumericUpDown()
-        Me.lables = New System.Windows.Forms.Label()
+        Me.l4W = New System.Windows.Forms.Label()
         Me.nud4W = New System.Windows.Forms.NumericUpDown()
         Me.Label35 = New System.Windows.Forms.Label()
         Me.nud4Mo = New System.Windows.Forms.NumericUpDown()
@@ -345,15 +345,15 @@ Partial Class Main
         Me.p1.Controls.Add(Me.Label10)
         Me.p1.Controls.Add(Me.Label9)
         Me.p1.Controls.Add(Me.nud1S)
-        Me.p1.Controls.Add(Me.nudMs)
+        Me.p1.Controls.Add(Me.l1Mi)
         Me.p1.Controls.Add(Me.nud1Mi)
-        Me.p1.Controls.Add(Me.nudHs)
+        Me.p1.Controls.Add(Me.l1H)
         Me.p1.Controls.Add(Me.nud1H)
-        Me.p1.Controls.Add(Me.nudDs)
+        Me.p1.Controls.Add(Me.l1D)
         Me.p1.Controls.Add(Me.nud1D)
-        Me.p1.Controls.Add(Me.nudWdd)
+        Me.p1.Controls.Add(Me.l1W)
         Me.p1.Controls.Add(Me.nud1W)
-        Me.p1.Controls.Add(Me.nudModdd)
+        Me.p1.Controls.Add(Me.l1Mo)
         Me.p1.Controls.Add(Me.nud1Mo)
         Me.p1.Controls.Add(Me.Label3)
         Me.p1.Controls.Add(Me.nud1Y)
@@ -527,15 +527,15 @@ Partial Class Main
         Me.nud1S.TabIndex = 2024
         Me.nud1S.ThousandsSeparator = True
         '
-        'nudMs
+        'l1Mi
         '
-        Me.nudMs.AutoSize = True
-        Me.nudMs.Location = New System.Drawing.Point(383, 76)
-        Me.nudMs.Margin = New System.Windows.Forms.Padding(2, 0, 2, 0)
-        Me.nudMs.Name = "nudMs"
-        Me.nudMs.Size = New System.Drawing.Size(62, 16)
-        Me.nudMs.TabIndex = 2020
-        Me.nudMs.Text = "Minute(s)"
+        Me.l1Mi.AutoSize = True
+        Me.l1Mi.Location = New System.Drawing.Point(383, 76)
+        Me.l1Mi.Margin = New System.Windows.Forms.Padding(2, 0, 2, 0)
+        Me.l1Mi.Name = "l1Mi"
+        Me.l1Mi.Size = New System.Drawing.Size(62, 16)
+        Me.l1Mi.TabIndex = 2020
+        Me.l1Mi.Text = "Minute(s)"
         '
         'nud1Mi
         '
@@ -548,15 +548,15 @@ Partial Class Main
         Me.nud1Mi.TabIndex = 2021
         Me.nud1Mi.ThousandsSeparator = True
         '
-        'nudHs
+        'l1H
         '
-        Me.nudHs.AutoSize = True
-        Me.nudHs.Location = New System.Drawing.Point(204, 76)
-        Me.nudHs.Margin = New System.Windows.Forms.Padding(2, 0, 2, 0)
-        Me.nudHs.Name = "nudHs"
-        Me.nudHs.Size = New System.Drawing.Size(51, 16)
-        Me.nudHs.TabIndex = 2017
-        Me.nudHs.Text = "Hour(s)"
+        Me.l1H.AutoSize = True
+        Me.l1H.Location = New System.Drawing.Point(204, 76)
+        Me.l1H.Margin = New System.Windows.Forms.Padding(2, 0, 2, 0)
+        Me.l1H.Name = "l1H"
+        Me.l1H.Size = New System.Drawing.Size(51, 16)
+        Me.l1H.TabIndex = 2017
+        Me.l1H.Text = "Hour(s)"
         '
         'nud1H
         '
@@ -569,15 +569,15 @@ Partial Class Main
         Me.nud1H.TabIndex = 2018
         Me.nud1H.ThousandsSeparator = True
         '
-        'nudDs
+        'l1D
         '
-        Me.nudDs.AutoSize = True
-        Me.nudDs.Location = New System.Drawing.Point(30, 76)
-        Me.nudDs.Margin = New System.Windows.Forms.Padding(2, 0, 2, 0)
-        Me.nudDs.Name = "nudDs"
-        Me.nudDs.Size = New System.Drawing.Size(45, 16)
-        Me.nudDs.TabIndex = 2014
-        Me.nudDs.Text = "Day(s)"
+        Me.l1D.AutoSize = True
+        Me.l1D.Location = New System.Drawing.Point(30, 76)
+        Me.l1D.Margin = New System.Windows.Forms.Padding(2, 0, 2, 0)
+        Me.l1D.Name = "l1D"
+        Me.l1D.Size = New System.Drawing.Size(45, 16)
+        Me.l1D.TabIndex = 2014
+        Me.l1D.Text = "Day(s)"
         '
         'nud1D
         '
@@ -590,15 +590,15 @@ Partial Class Main
         Me.nud1D.TabIndex = 2015
         Me.nud1D.ThousandsSeparator = True
         '
-        'nudWdd
+        'l1W
         '
-        Me.nudWdd.AutoSize = True
-        Me.nudWdd.Location = New System.Drawing.Point(389, 44)
-        Me.nudWdd.Margin = New System.Windows.Forms.Padding(2, 0, 2, 0)
-        Me.nudWdd.Name = "nudWdd"
-        Me.nudWdd.Size = New System.Drawing.Size(56, 16)
-        Me.nudWdd.TabIndex = 2011
-        Me.nudWdd.Text = "Week(s)"
+        Me.l1W.AutoSize = True
+        Me.l1W.Location = New System.Drawing.Point(389, 44)
+        Me.l1W.Margin = New System.Windows.Forms.Padding(2, 0, 2, 0)
+        Me.l1W.Name = "l1W"
+        Me.l1W.Size = New System.Drawing.Size(56, 16)
+        Me.l1W.TabIndex = 2011
+        Me.l1W.Text = "Week(s)"
         '
         'nud1W
         '
@@ -611,15 +611,15 @@ Partial Class Main
         Me.nud1W.TabIndex = 2012
         Me.nud1W.ThousandsSeparator = True
         '
-        'nudModdd
+        'l1Mo
         '
-        Me.nudModdd.AutoSize = True
-        Me.nudModdd.Location = New System.Drawing.Point(196, 44)
-        Me.nudModdd.Margin = New System.Windows.Forms.Padding(2, 0, 2, 0)
-        Me.nudModdd.Name = "nudModdd"
-        Me.nudModdd.Size = New System.Drawing.Size(59, 16)
-        Me.nudModdd.TabIndex = 2008
-        Me.nudModdd.Text = "Month(s)"
+        Me.l1Mo.AutoSize = True
+        Me.l1Mo.Location = New System.Drawing.Point(196, 44)
+        Me.l1Mo.Margin = New System.Windows.Forms.Padding(2, 0, 2, 0)
+        Me.l1Mo.Name = "l1Mo"
+        Me.l1Mo.Size = New System.Drawing.Size(59, 16)
+        Me.l1Mo.TabIndex = 2008
+        Me.l1Mo.Text = "Month(s)"
         '
         'nud1Mo
         '
@@ -1371,7 +1371,7 @@ Partial Class Main
         Me.p4.Controls.Add(Me.nud4H)
         Me.p4.Controls.Add(Me.Label33)
         Me.p4.Controls.Add(Me.nud4D)
-        Me.p4.Controls.Add(Me.lables)
+        Me.p4.Controls.Add(Me.l4W)
         Me.p4.Controls.Add(Me.nud4W)
         Me.p4.Controls.Add(Me.Label35)
         Me.p4.Controls.Add(Me.nud4Mo)
@@ -1697,15 +1697,15 @@ Partial Class Main
         Me.nud4D.TabIndex = 5010
         Me.nud4D.ThousandsSeparator = True
         '
-        'lables
+        'l4W
         '
-        Me.lables.AutoSize = True
-        Me.lables.Location = New System.Drawing.Point(438, 12)
-        Me.lables.Margin = New System.Windows.Forms.Padding(2, 0, 2, 0)
-        Me.lables.Name = "lables"
-        Me.lables.Size = New System.Drawing.Size(56, 16)
-        Me.lables.TabIndex = 5006
-        Me.lables.Text = "Week(s)"
+        Me.l4W.AutoSize = True
+        Me.l4W.Location = New System.Drawing.Point(438, 12)
+        Me.l4W.Margin = New System.Windows.Forms.Padding(2, 0, 2, 0)
+        Me.l4W.Name = "l4W"
+        Me.l4W.Size = New System.Drawing.Size(56, 16)
+        Me.l4W.TabIndex = 5006
+        Me.l4W.Text = "Week(s)"
         '
         'nud4W
         '
