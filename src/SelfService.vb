@@ -348,7 +348,7 @@ ErrPath:
 
                 Case "WEEK" ' Calculate how many of each day (Sunday ~ Saturday) is in the selected date period.
                     Try
-                        Dim staInc, staMon, staTue, staWed, staThu, staFri, staSat As Long
+                        Dim staSun, staMon, staTue, staWed, staThu, staFri, staSat As Long
 
                         ' Reset the displayed statistic.
                         .tb3Sun.Text = "0"
@@ -376,7 +376,7 @@ ErrPath:
                         ' Calculate the day in between selected dates.
                         Do
                             Select Case traFrom.DayOfWeek
-                                Case DayOfWeek.Sunday : staInc += 1
+                                Case DayOfWeek.Sunday : staSun += 1
                                 Case DayOfWeek.Monday : staMon += 1
                                 Case DayOfWeek.Tuesday : staTue += 1
                                 Case DayOfWeek.Wednesday : staWed += 1
@@ -390,7 +390,7 @@ ErrPath:
                         Loop While traFrom.Date <= traTo.Date
 
                         ' Display results.
-                        .tb3Sun.Text = Format(CLng(staInc), "#,0").ToString
+                        .tb3Sun.Text = Format(CLng(staSun), "#,0").ToString
                         .tb3Mon.Text = Format(CLng(staMon), "#,0").ToString
                         .tb3Tues.Text = Format(CLng(staTue), "#,0").ToString
                         .tb3Wed.Text = Format(CLng(staWed), "#,0").ToString
@@ -399,7 +399,7 @@ ErrPath:
                         .tb3Sat.Text = Format(CLng(staSat), "#,0").ToString
 
                         ' Weekends are Sunday plus Saturday; weekdays are the other five.
-                        .tb3Weekends.Text = Format(CLng(staInc + staSat), "#,0").ToString
+                        .tb3Weekends.Text = Format(CLng(staSun + staSat), "#,0").ToString
                         .tb3Weekdays.Text = Format(CLng(staMon + staTue + staWed + staThu + staFri), "#,0").ToString
 
                     Catch ex As Exception
