@@ -255,7 +255,7 @@ ErrPath:
                           (.nud1S.Value)
 
                         ' Based on the choice of adding or minusting, display the result.
-                        dtResult = dtResult.AddSeconds(CType(IIf(.rb1Add.Checked, (totalSeconds), (-totalSeconds)), Double))
+                        dtResult = dtResult.AddSeconds(IIf(.rb1Add.Checked, totalSeconds, -totalSeconds))
                         .tb1Result.Text = Format(dtResult, "Long Date") & " " & Format(dtResult, "Long Time")
 
                     Catch ex As Exception
@@ -274,13 +274,13 @@ ErrPath:
                           (.nud4S.Value)
 
                         ' Convert from the total seconds.
-                        .tb4Y.Text = Format(CDbl(totalSeconds / 3600 / 24 / 365.25), "#,0.###").ToString
-                        .tb4Mo.Text = Format(CDbl(totalSeconds / 3600 / 24 / 30.4375), "#,0.##").ToString
-                        .tb4W.Text = Format(CDbl(totalSeconds / 3600 / 24 / 7), "#,0.#").ToString
-                        .tb4D.Text = Format(CDbl(totalSeconds / 3600 / 24), "#,0.#").ToString
-                        .tb4H.Text = Format(CDbl(totalSeconds / 3600), "#,0.#").ToString
-                        .tb4Mi.Text = Format(CDbl(totalSeconds / 60), "#,0.#").ToString
-                        .tb4S.Text = Format(CDbl(totalSeconds), "#,0").ToString
+                        .tb4Y.Text = Format(totalSeconds / 3600 / 24 / 365.25, "#,0.###")
+                        .tb4Mo.Text = Format(totalSeconds / 3600 / 24 / 30.4375, "#,0.##")
+                        .tb4W.Text = Format(totalSeconds / 3600 / 24 / 7, "#,0.#")
+                        .tb4D.Text = Format(totalSeconds / 3600 / 24, "#,0.#")
+                        .tb4H.Text = Format(totalSeconds / 3600, "#,0.#")
+                        .tb4Mi.Text = Format(totalSeconds / 60, "#,0.#")
+                        .tb4S.Text = Format(totalSeconds, "#,0")
 
                     Catch ex As Exception
                         MsgBox("The sources are out of range.", vbExclamation)
@@ -295,13 +295,13 @@ ErrPath:
                         Dim totalSeconds As Long = DateDiff(DateInterval.Second, dtFrom, dtTo)
 
                         ' Convert from the total seconds.
-                        .tb2Y.Text = Format(CDbl(totalSeconds / 3600 / 24 / 365.25), "#,0.###").ToString
-                        .tb2Mo.Text = Format(CDbl(totalSeconds / 3600 / 24 / 30.4375), "#,0.##").ToString
-                        .tb2W.Text = Format(CDbl(totalSeconds / 3600 / 24 / 7), "#,0.#").ToString
-                        .tb2D.Text = Format(CDbl(totalSeconds / 3600 / 24), "#,0.#").ToString
-                        .tb2H.Text = Format(CDbl(totalSeconds / 3600), "#,0.#").ToString
-                        .tb2Mi.Text = Format(CDbl(totalSeconds / 60), "#,0.#").ToString
-                        .tb2S.Text = Format(CDbl(totalSeconds), "#,0").ToString
+                        .tb2Y.Text = Format(totalSeconds / 3600 / 24 / 365.25, "#,0.###")
+                        .tb2Mo.Text = Format(totalSeconds / 3600 / 24 / 30.4375, "#,0.##")
+                        .tb2W.Text = Format(totalSeconds / 3600 / 24 / 7, "#,0.#")
+                        .tb2D.Text = Format(totalSeconds / 3600 / 24, "#,0.#")
+                        .tb2H.Text = Format(totalSeconds / 3600, "#,0.#")
+                        .tb2Mi.Text = Format(totalSeconds / 60, "#,0.#")
+                        .tb2S.Text = Format(totalSeconds, "#,0")
 
                         Dim leftSeconds As Double
                         Dim tiYr As Long = Fix(totalSeconds / 3600 / 24 / 365.25)
@@ -318,7 +318,7 @@ ErrPath:
                         Dim tiHr As Long = Fix(leftSeconds / 3600)
                         leftSeconds = leftSeconds Mod 3600
                         Dim tiMi As Long = Fix(leftSeconds / 60)
-                        leftSeconds = CInt(leftSeconds Mod 60)
+                        leftSeconds = leftSeconds Mod 60
                         ' The first line replaces the old text; the following lines append,
                         ' skipping zero parts.
                         .tb2Integ.Text = IIf(tiYr <> 0, tiYr & " Years", "").ToString
@@ -390,17 +390,17 @@ ErrPath:
                         Loop While traFrom.Date <= traTo.Date
 
                         ' Display results.
-                        .tb3Sun.Text = Format(CLng(staSun), "#,0").ToString
-                        .tb3Mon.Text = Format(CLng(staMon), "#,0").ToString
-                        .tb3Tues.Text = Format(CLng(staTue), "#,0").ToString
-                        .tb3Wed.Text = Format(CLng(staWed), "#,0").ToString
-                        .tb3Thur.Text = Format(CLng(staThu), "#,0").ToString
-                        .tb3Fri.Text = Format(CLng(staFri), "#,0").ToString
-                        .tb3Sat.Text = Format(CLng(staSat), "#,0").ToString
+                        .tb3Sun.Text = Format(staSun, "#,0")
+                        .tb3Mon.Text = Format(staMon, "#,0")
+                        .tb3Tues.Text = Format(staTue, "#,0")
+                        .tb3Wed.Text = Format(staWed, "#,0")
+                        .tb3Thur.Text = Format(staThu, "#,0")
+                        .tb3Fri.Text = Format(staFri, "#,0")
+                        .tb3Sat.Text = Format(staSat, "#,0")
 
                         ' Weekends are Sunday plus Saturday; weekdays are the other five.
-                        .tb3Weekends.Text = Format(CLng(staSun + staSat), "#,0").ToString
-                        .tb3Weekdays.Text = Format(CLng(staMon + staTue + staWed + staThu + staFri), "#,0").ToString
+                        .tb3Weekends.Text = Format(staSun + staSat, "#,0")
+                        .tb3Weekdays.Text = Format(staMon + staTue + staWed + staThu + staFri, "#,0")
 
                     Catch ex As Exception
                         MsgBox("The [From/To] date is out of range.", vbExclamation)
