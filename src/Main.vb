@@ -49,7 +49,7 @@ Partial Public Class Main
     ''' Starts False, so no calculation is in progress when the form is constructed. It is not
     ''' shared between instances; each Main form has its own flag.
     ''' </summary>
-    Private _calculating As Boolean 'Flag used to determine if we are within a /Calculate /Calculation /Calculator call or not / or if the machine is busy
+    Private _calculating As Boolean 'Flag used to determine if we are within a calculation or not
 
     ''' <summary>
     ''' The debugger steps over this constructor instead of into it.
